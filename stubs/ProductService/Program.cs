@@ -11,6 +11,10 @@ builder.Services.AddSingleton(new ProductService(JsonSerializer.Deserialize<List
     File.ReadAllText(Path.Combine(AppContext.BaseDirectory, "products.json")))));
 var app = builder.Build();
 ((IApplicationBuilder)app).UseSoapEndpoint<ProductService>("/ProductService.asmx", new SoapEncoderOptions(), SoapSerializer.XmlSerializer);
+// 別のオリジンから読み込まれた Silverlight アプリが呼び出せるように、クロスドメインポリシーを返す
+app.MapGet("/clientaccesspolicy.xml", () => Results.Content(
+    "<access-policy><cross-domain-access><policy><allow-from http-request-headers=\"SOAPAction,Content-Type\"><domain uri=\"*\"/></allow-from>" +
+    "<grant-to><resource path=\"/\" include-subpaths=\"true\"/></grant-to></policy></cross-domain-access></access-policy>", "text/xml"));
 app.Run();
 
 public class Product {
