@@ -170,15 +170,16 @@ Public Class BarcodeControl
             End If
         Next
 
+        Dim barsWidth As Integer = runs.Sum()
         Dim left As Integer = Pixels(boundaryZoneX)
         Dim top As Integer = Pixels(boundaryZoneY)
-        Dim bottom As Integer = Height - top - Font.Height - Pixels(textDistance)
-        Dim textTop As Integer = bottom + Pixels(textDistance)
+        Dim textTop As Integer = Height - top - Font.Height
+        Dim bottom As Integer = textTop - Pixels(textDistance)
         Using fore As New SolidBrush(ForeColor), back As New SolidBrush(BackColor)
             If BearersBar = BarcodeBearersBar.Rectangle Then
                 'The frame keeps a quiet zone of ten narrow bars between itself and the bars.
                 Dim thickness As Integer = 2 * narrow
-                Dim frame As New Rectangle(left, top, runs.Sum() + 2 * (thickness + 10 * narrow), bottom - top)
+                Dim frame As New Rectangle(left, top, barsWidth + 2 * (thickness + 10 * narrow), bottom - top)
                 e.Graphics.FillRectangle(fore, frame)
                 frame.Inflate(-thickness, -thickness)
                 e.Graphics.FillRectangle(back, frame)
@@ -187,7 +188,7 @@ Public Class BarcodeControl
                 bottom = frame.Bottom
             End If
             'The text is centred under the bars.
-            Dim text As New RectangleF(left, textTop, runs.Sum(), Font.Height)
+            Dim text As New RectangleF(left, textTop, barsWidth, Font.Height)
             For i As Integer = 0 To runs.Count - 1 Step 2
                 e.Graphics.FillRectangle(fore, left, top, runs(i), bottom - top)
                 left += runs(i) + If(i + 1 < runs.Count, runs(i + 1), 0)
