@@ -117,7 +117,7 @@ Partial Class SampleApplication
         Me.BarcodeControl2.NarrowBarWidthMilli = New Decimal(New Integer() {353, 0, 0, 196608})
         Me.BarcodeControl2.PreviousRotation = TechnoRiver.BarcodeDeveloper.BarcodeControl.BarcodeRotation.Angle0
         Me.BarcodeControl2.Size = New System.Drawing.Size(220, 68)
-        Me.BarcodeControl2.Symbology = TechnoRiver.BarcodeDeveloper.BarcodeControl.BarcodeSymbology.Code39
+        Me.BarcodeControl2.Symbology = TechnoRiver.BarcodeDeveloper.BarcodeControl.BarcodeSymbology.Code39ASCII
         Me.BarcodeControl2.TabIndex = 5
         Me.BarcodeControl2.TextDistanceInch = New Decimal(New Integer() {0, 0, 0, 0})
         Me.BarcodeControl2.TextDistanceMilli = New Decimal(New Integer() {0, 0, 0, 0})
@@ -170,7 +170,7 @@ Partial Class SampleApplication
         Me.BarcodeControl4.NarrowBarWidthMilli = New Decimal(New Integer() {353, 0, 0, 196608})
         Me.BarcodeControl4.PreviousRotation = TechnoRiver.BarcodeDeveloper.BarcodeControl.BarcodeRotation.Angle0
         Me.BarcodeControl4.Size = New System.Drawing.Size(207, 68)
-        Me.BarcodeControl4.Symbology = TechnoRiver.BarcodeDeveloper.BarcodeControl.BarcodeSymbology.I2of5
+        Me.BarcodeControl4.Symbology = TechnoRiver.BarcodeDeveloper.BarcodeControl.BarcodeSymbology.ITF14
         Me.BarcodeControl4.TabIndex = 7
         Me.BarcodeControl4.TextDistanceInch = New Decimal(New Integer() {0, 0, 0, 0})
         Me.BarcodeControl4.TextDistanceMilli = New Decimal(New Integer() {0, 0, 0, 0})

@@ -7,7 +7,9 @@ Public Class BarcodeControl
 
     Public Enum BarcodeSymbology
         Code39
+        Code39ASCII
         I2of5
+        ITF14
     End Enum
 
     Public Enum BarcodeBearersBar
@@ -144,9 +146,15 @@ Public Class BarcodeControl
         Return CInt(Math.Round(inches * Dpi))
     End Function
 
-    'I2of5 takes pairs of digits: an odd count gets the GS1 mod-10 check digit, so 13 digits make an ITF-14.
+    'Plain Code 39 holds only these; Code 39 ASCII spells the rest of ASCII in pairs of them.
+    Private Const Code39Characters As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ-. $/+%"
+
+    'ITF14 is Interleaved 2 of 5 of fourteen digits: an odd count gets the GS1 mod-10 check digit, so 13 digits make an ITF-14.
     Private Function EncodedData() As String
-        If Symbology <> BarcodeSymbology.I2of5 OrElse BarcodeData.Length Mod 2 = 0 Then Return BarcodeData
+        If Symbology = BarcodeSymbology.Code39 AndAlso BarcodeData.Any(Function(c) Not Code39Characters.Contains(c)) Then
+            Throw New ArgumentException("Plain Code 39 cannot encode " & BarcodeData & "; Code 39 ASCII can.")
+        End If
+        If Symbology <> BarcodeSymbology.ITF14 OrElse BarcodeData.Length Mod 2 = 0 Then Return BarcodeData
         Dim sum As Integer = 0
         For i As Integer = 0 To BarcodeData.Length - 1
             sum += Val(BarcodeData(BarcodeData.Length - 1 - i)) * If(i Mod 2 = 0, 3, 1)
@@ -157,7 +165,7 @@ Public Class BarcodeControl
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         Dim data As String = EncodedData()
-        Dim modules As Boolean() = If(Symbology = BarcodeSymbology.I2of5, New ZXing.OneD.ITFWriter().encode(data), New ZXing.OneD.Code39Writer().encode(data))
+        Dim modules As Boolean() = If(Symbology = BarcodeSymbology.I2of5 OrElse Symbology = BarcodeSymbology.ITF14, New ZXing.OneD.ITFWriter().encode(data), New ZXing.OneD.Code39Writer().encode(data))
         'Each run of ZXing's modules is one bar or space: a run of one module is narrow, a longer one wide.
         Dim narrow As Integer = Math.Max(1, Pixels(narrowBarWidth))
         Dim wide As Integer = CInt(Math.Round(narrow * BarRatio))
